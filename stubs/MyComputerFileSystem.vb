@@ -7,12 +7,12 @@
 Namespace My
 
     Partial Friend Class MyComputer
-        Private fileSystemStandIn As FileSystemStandIn
+        Private standIn As FileSystemStandIn
 
         Public Shadows ReadOnly Property FileSystem() As FileSystemStandIn
             Get
-                If fileSystemStandIn Is Nothing Then fileSystemStandIn = New FileSystemStandIn(MyBase.FileSystem)
-                Return fileSystemStandIn
+                If standIn Is Nothing Then standIn = New FileSystemStandIn(MyBase.FileSystem)
+                Return standIn
             End Get
         End Property
     End Class
