@@ -39,7 +39,7 @@ Public Class botto
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
-        ' Recycled first because the write below appends; otherwise each save would stack onto
+        ' Deleted first because the write below appends; otherwise each save would stack onto
         ' earlier ones.
         If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.CurrentDirectory + "\bottom.txt") Then My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.CurrentDirectory + "\bottom.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
         My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.CurrentDirectory + "\bottom.txt", newcod.Text, True)

@@ -26,7 +26,7 @@ Public Class content
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' The old file goes to the recycle bin first because the write below appends, so the file
+        ' The old file is deleted first because the write below appends, so the file
         ' holds only the current new code.
         If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.CurrentDirectory + "\content.txt") Then
             My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.CurrentDirectory + "\content.txt", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)

@@ -32,7 +32,7 @@ Public Class lins
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
-        ' The old file goes to the recycle bin first, so the appending write below starts a new
+        ' The old file is deleted first, so the appending write below starts a new
         ' file holding only the current output.
         If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.CurrentDirectory & "\links.txt") Then
             My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.CurrentDirectory & "\links.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)

@@ -27,7 +27,7 @@ Public Class sidlinl
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' The old file goes to the Recycle Bin first, so the appending write starts a fresh file.
+        ' The old file is deleted first, so the appending write starts a fresh file.
         If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.CurrentDirectory & "\sidelinksl.txt") = True Then
             My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.CurrentDirectory & "\sidelinksl.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
         End If

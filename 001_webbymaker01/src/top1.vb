@@ -21,7 +21,7 @@ Public Class top1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' Any earlier top.txt is recycled first because the write below appends; without this,
+        ' Any earlier top.txt is deleted first because the write below appends; without this,
         ' each save would pile onto the old content.
         If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.CurrentDirectory + "\top.txt") = True Then
             My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.CurrentDirectory + "\top.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
