@@ -121,7 +121,7 @@ Public Class Form1
                 ' tb2 is empty in this branch, so adding tb2.Text contributes nothing and the
                 ' content is tb1 alone, with no comma.
                 If tb2.Text = Nothing Then
-                    Dim tb2Concat = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + tb2.Text + "''>"
+                    Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + tb2.Text + "''>"
                     ' Two single quotes stand in for the double quote, which would otherwise need
                     ' doubling inside every literal. l1 is a hidden label whose Text is the
                     ' designer literal """", one double-quote character, and Replace swaps every
@@ -130,60 +130,49 @@ Public Class Form1
                     ' name or keyword is turned into a double quote too. For example, name
                     ' "keywords" with words "a" and "b" gives <META name="keywords"
                     ' content="a,b">.
-                    Dim meta = Replace(tb2Concat, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                    tboutput.Text = meta
+                    tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                 Else
                     ' Each level below means every earlier box is filled. The content joins those
                     ' boxes with commas, and the first empty box ends the list.
                     If tb3.Text = Nothing Then
-                        Dim tb3Concat = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "''>"
-                        Dim meta = Replace(tb3Concat, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                        tboutput.Text = meta
+                        Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "''>"
+                        tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                     Else
                         If tb4.Text = Nothing Then
-                            Dim tb4Concat = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "''>"
-                            Dim meta = Replace(tb4Concat, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                            tboutput.Text = meta
+                            Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "''>"
+                            tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                         Else
                             If tb5.Text = Nothing Then
-                                Dim tb5count = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "''>"
-                                Dim meta = Replace(tb5count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                                tboutput.Text = meta
+                                Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "''>"
+                                tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                             Else
                                 If tb6.Text = Nothing Then
-                                    Dim tb6count = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "," + tb5.Text + "''>"
-                                    Dim meta = Replace(tb6count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                                    tboutput.Text = meta
+                                    Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "," + tb5.Text + "''>"
+                                    tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                                 Else
                                     If tb7.Text = Nothing Then
-                                        Dim tb7count = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "," + tb5.Text + "," + tb6.Text + "''>"
-                                        Dim meta = Replace(tb7count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                                        tboutput.Text = meta
+                                        Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "," + tb5.Text + "," + tb6.Text + "''>"
+                                        tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                                     Else
                                         If tb8.Text = Nothing Then
-                                            Dim tb8count = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "," + tb5.Text + "," + tb6.Text + "," + tb7.Text + "''>"
-                                            Dim meta = Replace(tb8count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                                            tboutput.Text = meta
+                                            Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "," + tb5.Text + "," + tb6.Text + "," + tb7.Text + "''>"
+                                            tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                                         Else
                                             If tb9.Text = Nothing Then
-                                                Dim tb9count = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "," + tb5.Text + "," + tb6.Text + "," + tb7.Text + "," + tb8.Text + "''>"
-                                                Dim meta = Replace(tb9count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                                                tboutput.Text = meta
+                                                Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "," + tb5.Text + "," + tb6.Text + "," + tb7.Text + "," + tb8.Text + "''>"
+                                                tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                                             Else
                                                 If tb10.Text = Nothing Then
-                                                    Dim tb10count = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "," + tb5.Text + "," + tb6.Text + "," + tb7.Text + "," + tb8.Text + "," + tb9.Text + "''>"
-                                                    Dim meta = Replace(tb10count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                                                    tboutput.Text = meta
+                                                    Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "," + tb5.Text + "," + tb6.Text + "," + tb7.Text + "," + tb8.Text + "," + tb9.Text + "''>"
+                                                    tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                                                 Else
                                                     If tb11.Text = Nothing Then
-                                                        Dim tb11count = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "," + tb5.Text + "," + tb6.Text + "," + tb7.Text + "," + tb8.Text + "," + tb9.Text + "," + tb10.Text + "''>"
-                                                        Dim meta = Replace(tb11count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                                                        tboutput.Text = meta
+                                                        Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "," + tb5.Text + "," + tb6.Text + "," + tb7.Text + "," + tb8.Text + "," + tb9.Text + "," + tb10.Text + "''>"
+                                                        tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                                                     Else
                                                         If tb12.Text = Nothing Then
-                                                            Dim tb12count = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "," + tb5.Text + "," + tb6.Text + "," + tb7.Text + "," + tb8.Text + "," + tb9.Text + "," + tb10.Text + "," + tb11.Text + "''>"
-                                                            Dim meta = Replace(tb12count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                                                            tboutput.Text = meta
+                                                            Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "," + tb5.Text + "," + tb6.Text + "," + tb7.Text + "," + tb8.Text + "," + tb9.Text + "," + tb10.Text + "," + tb11.Text + "''>"
+                                                            tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                                                         Else
                                                             ' All twelve first-column boxes are filled, so the
                                                             ' second column decides the rest of the tag.
@@ -210,76 +199,63 @@ Public Class Form1
         ' This is built only once all twelve first-column boxes hold text, which is the only way
         ' to reach this method. The trailing comma lets each branch below append tb1a directly.
         ' For example, words w1..w12 plus tb1a "x" give content "w1,...,w12,x".
-        Dim tbseict = tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "," + tb5.Text + "," + tb6.Text + "," + tb7.Text + "," + tb8.Text + "," + tb9.Text + "," + tb10.Text + "," + tb11.Text + "," + tb12.Text + ","
+        Dim firstColumn = tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "," + tb5.Text + "," + tb6.Text + "," + tb7.Text + "," + tb8.Text + "," + tb9.Text + "," + tb10.Text + "," + tb11.Text + "," + tb12.Text + ","
         ' Only tb1a is tested here. If it is empty, any text in tb2a to tb12a is ignored.
         If tb1a.Text = Nothing Then
-            ' With no second-column words, tbseict is not used, so the content has no trailing
-            ' comma.
-            Dim tbinputvalue = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "," + tb5.Text + "," + tb6.Text + "," + tb7.Text + "," + tb8.Text + "," + tb9.Text + "," + tb10.Text + "," + tb11.Text + "," + tb12.Text + "''>"
-            Dim meta = Replace(tbinputvalue, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-            tboutput.Text = meta
+            ' With no second-column words, firstColumn is not used, so the content has no
+            ' trailing comma.
+            Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + tb1.Text + "," + tb2.Text + "," + tb3.Text + "," + tb4.Text + "," + tb5.Text + "," + tb6.Text + "," + tb7.Text + "," + tb8.Text + "," + tb9.Text + "," + tb10.Text + "," + tb11.Text + "," + tb12.Text + "''>"
+            tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
         Else
             If tb2a.Text = Nothing Then
                 ' Exactly one second-column word, so nothing follows tb1a.
-                Dim tbinputvalueconcat = "<META name=''" + tbinput.Text + "'' content=''" + tbseict + tb1a.Text + "''>"
-                Dim meta = Replace(tbinputvalueconcat, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                tboutput.Text = meta
+                Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + firstColumn + tb1a.Text + "''>"
+                tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
             Else
                 If tb3a.Text = Nothing Then
-                    Dim tb3count = "<META name=''" + tbinput.Text + "'' content=''" + tbseict + tb1a.Text + "," + tb2a.Text + "''>"
-                    Dim meta = Replace(tb3count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                    tboutput.Text = meta
+                    Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + firstColumn + tb1a.Text + "," + tb2a.Text + "''>"
+                    tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                 Else
                     If tb4a.Text = Nothing Then
-                        Dim tb4count = "<META name=''" + tbinput.Text + "'' content=''" + tbseict + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "''>"
-                        Dim meta = Replace(tb4count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                        tboutput.Text = meta
+                        Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + firstColumn + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "''>"
+                        tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                     Else
                         If tb5a.Text = Nothing Then
-                            Dim tb5count = "<META name=''" + tbinput.Text + "'' content=''" + tbseict + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "," + tb4a.Text + "''>"
-                            Dim meta = Replace(tb5count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                            tboutput.Text = meta
+                            Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + firstColumn + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "," + tb4a.Text + "''>"
+                            tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                         Else
                             If tb6a.Text = Nothing Then
-                                Dim tb6count = "<META name=''" + tbinput.Text + "'' content=''" + tbseict + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "," + tb4a.Text + "," + tb5a.Text + "''>"
-                                Dim meta = Replace(tb6count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                                tboutput.Text = meta
+                                Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + firstColumn + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "," + tb4a.Text + "," + tb5a.Text + "''>"
+                                tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                             Else
                                 If tb7a.Text = Nothing Then
-                                    Dim tb7count = "<META name=''" + tbinput.Text + "'' content=''" + tbseict + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "," + tb4a.Text + "," + tb5a.Text + "," + tb6a.Text + "''>"
-                                    Dim meta = Replace(tb7count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                                    tboutput.Text = meta
+                                    Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + firstColumn + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "," + tb4a.Text + "," + tb5a.Text + "," + tb6a.Text + "''>"
+                                    tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                                 Else
                                     If tb8a.Text = Nothing Then
-                                        Dim tb8count = "<META name=''" + tbinput.Text + "'' content=''" + tbseict + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "," + tb4a.Text + "," + tb5a.Text + "," + tb6a.Text + "," + tb7a.Text + "''>"
-                                        Dim meta = Replace(tb8count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                                        tboutput.Text = meta
+                                        Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + firstColumn + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "," + tb4a.Text + "," + tb5a.Text + "," + tb6a.Text + "," + tb7a.Text + "''>"
+                                        tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                                     Else
                                         If tb9a.Text = Nothing Then
-                                            Dim tb9count = "<META name=''" + tbinput.Text + "'' content=''" + tbseict + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "," + tb4a.Text + "," + tb5a.Text + "," + tb6a.Text + "," + tb7a.Text + "," + tb8a.Text + "''>"
-                                            Dim meta = Replace(tb9count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                                            tboutput.Text = meta
+                                            Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + firstColumn + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "," + tb4a.Text + "," + tb5a.Text + "," + tb6a.Text + "," + tb7a.Text + "," + tb8a.Text + "''>"
+                                            tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                                         Else
                                             If tb10a.Text = Nothing Then
-                                                Dim tb10count = "<META name=''" + tbinput.Text + "'' content=''" + tbseict + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "," + tb4a.Text + "," + tb5a.Text + "," + tb6a.Text + "," + tb7a.Text + "," + tb8a.Text + "," + tb9a.Text + "''>"
-                                                Dim meta = Replace(tb10count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                                                tboutput.Text = meta
+                                                Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + firstColumn + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "," + tb4a.Text + "," + tb5a.Text + "," + tb6a.Text + "," + tb7a.Text + "," + tb8a.Text + "," + tb9a.Text + "''>"
+                                                tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                                             Else
                                                 If tb11a.Text = Nothing Then
-                                                    Dim tb11count = "<META name=''" + tbinput.Text + "'' content=''" + tbseict + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "," + tb4a.Text + "," + tb5a.Text + "," + tb6a.Text + "," + tb7a.Text + "," + tb8a.Text + "," + tb9a.Text + "," + tb10a.Text + "''>"
-                                                    Dim meta = Replace(tb11count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                                                    tboutput.Text = meta
+                                                    Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + firstColumn + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "," + tb4a.Text + "," + tb5a.Text + "," + tb6a.Text + "," + tb7a.Text + "," + tb8a.Text + "," + tb9a.Text + "," + tb10a.Text + "''>"
+                                                    tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                                                 Else
                                                     If tb12a.Text = Nothing Then
-                                                        Dim tb12count = "<META name=''" + tbinput.Text + "'' content=''" + tbseict + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "," + tb4a.Text + "," + tb5a.Text + "," + tb6a.Text + "," + tb7a.Text + "," + tb8a.Text + "," + tb9a.Text + "," + tb10a.Text + "," + tb11a.Text + "''>"
-                                                        Dim meta = Replace(tb12count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                                                        tboutput.Text = meta
+                                                        Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + firstColumn + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "," + tb4a.Text + "," + tb5a.Text + "," + tb6a.Text + "," + tb7a.Text + "," + tb8a.Text + "," + tb9a.Text + "," + tb10a.Text + "," + tb11a.Text + "''>"
+                                                        tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                                                     Else
                                                         ' All twenty-four boxes are filled, so every keyword
                                                         ' is included and there is no further check.
-                                                        Dim tb13count = "<META name=''" + tbinput.Text + "'' content=''" + tbseict + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "," + tb4a.Text + "," + tb5a.Text + "," + tb6a.Text + "," + tb7a.Text + "," + tb8a.Text + "," + tb9a.Text + "," + tb10a.Text + "," + tb11a.Text + "," + tb12a.Text + "''>"
-                                                        Dim meta = Replace(tb13count, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
-                                                        tboutput.Text = meta
+                                                        Dim tag = "<META name=''" + tbinput.Text + "'' content=''" + firstColumn + tb1a.Text + "," + tb2a.Text + "," + tb3a.Text + "," + tb4a.Text + "," + tb5a.Text + "," + tb6a.Text + "," + tb7a.Text + "," + tb8a.Text + "," + tb9a.Text + "," + tb10a.Text + "," + tb11a.Text + "," + tb12a.Text + "''>"
+                                                        tboutput.Text = Replace(tag, "''", l1.Text, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)
                                                     End If
                                                 End If
                                             End If
