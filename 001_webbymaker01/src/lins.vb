@@ -38,6 +38,6 @@ Public Class lins
             My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.CurrentDirectory & "\links.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
         End If
 
-        My.Computer.FileSystem.WriteAllText((My.Computer.FileSystem.CurrentDirectory & "\links.txt"), newcod.Text, True)
+        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.CurrentDirectory & "\links.txt", newcod.Text, True)
     End Sub
 End Class

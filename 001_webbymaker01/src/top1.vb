@@ -2,12 +2,12 @@ Public Class top1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Seeds the output from the original code on first use, before the empty check below.
-        If newcod.Text = "" Then newcod.text = originalco.Text
+        If newcod.Text = "" Then newcod.Text = originalco.Text
         If originalco.Text = "" Then Exit Sub
         ' Empty add text leaves the output unchanged.
         If add.Text = "" Then
         ElseIf hy.Checked = True Then
-            newcod.Text = newcod.Text + before.Text + beforeh.Text + url.Text + afterh.Text + add.text + after.Text
+            newcod.Text = newcod.Text + before.Text + beforeh.Text + url.Text + afterh.Text + add.Text + after.Text
 
         Else
             newcod.Text = newcod.Text + before.Text + add.Text + after.Text
